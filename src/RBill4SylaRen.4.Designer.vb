@@ -1,0 +1,4 @@
+Partial Public Class RBill4SylaRen
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
