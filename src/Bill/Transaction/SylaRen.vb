@@ -202,6 +202,8 @@ Public Class SylaRen
             dtProperProduct.Columns.Add(New DataColumn("Quantity", System.Type.GetType("System.Decimal")))
             dtProperProduct.Columns.Add(New DataColumn("AmountWithOutProductDisc", System.Type.GetType("System.Decimal")))
             dtProperProduct.Columns.Add(New DataColumn("DiscAmount", System.Type.GetType("System.Decimal")))
+            dtProperProduct.Columns.Add(New DataColumn("BrandName", System.Type.GetType("System.String")))
+            dtProperProduct.Columns.Add(New DataColumn("UnitDescription", System.Type.GetType("System.String")))
             ' iCount is moved forward inside the loop to skip the rows already merged for the same
             ' product. This relies on rows of one product being adjacent in the detail XML. The
             ' upper bound is fixed when the loop starts. Example: rows A, A, A, B merge A at
@@ -212,8 +214,11 @@ Public Class SylaRen
                 ' The serial number counts merged products, not source rows.
                 objRow(0) = Count
                 objRow(1) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("ProductFullName")
-                objRow(5) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Quantity")
-                objRow(6) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc")
+                objRow(4) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Price")
+                objRow(6) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Quantity")
+                objRow(7) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc")
+                objRow(9) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("BrandName")
+                objRow(10) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("UnitDescription")
                 ' The product code goes unquoted into the filter expression, so it must be a
                 ' numeric value. Sorting by BatchDescription fixes the order of batches in the
                 ' joined list.
@@ -241,9 +246,9 @@ Public Class SylaRen
                     decTotalDiscAmt = Val(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("PDiscountAmt"))
                     decAmount = Val(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc"))
                 End If
-                objRow(4) = iQuantity
-
-                objRow(7) = decTotalDiscAmt
+                objRow(6) = iQuantity
+                objRow(7) = decAmount
+                objRow(8) = decTotalDiscAmt
                 objRow(2) = batchid
 
                 dtProperProduct.Rows.Add(objRow)
@@ -326,14 +331,14 @@ Public Class SylaRen
                 XrBill4SylaRen.lblCustPhoneNo.Text = "Phone : " & Customer.CALandLine
                 XrBill4SylaRen.lblCustMobileNo.Text = "Mobile : " & Customer.CAMobile
 
-                If Customer.CSTNumber <> "" Then
-                    XrBill4SylaRen.lblCustTINNo.Text = "TIN : " & Customer.CSTNumber
+                If Customer.TINNumber <> "" Then
+                    XrBill4SylaRen.lblCustTINNo.Text = "TIN : " & Customer.TINNumber
                 Else
                     XrBill4SylaRen.lblCustTINNo.Text = ""
                 End If
 
-                If Customer.TINNumber <> "" Then
-                    XrBill4SylaRen.lblCustCSTNo.Text = "CST : " & Customer.TINNumber
+                If Customer.CSTNumber <> "" Then
+                    XrBill4SylaRen.lblCustCSTNo.Text = "CST : " & Customer.CSTNumber
                 Else
                     XrBill4SylaRen.lblCustCSTNo.Text = ""
                 End If
@@ -349,6 +354,7 @@ Public Class SylaRen
                 XrBill4SylaRen.cellCustAddress1.Text = ""
                 XrBill4SylaRen.cellCustAddress2.Text = ""
                 XrBill4SylaRen.cellCustAddress3.Text = ""
+                XrBill4SylaRen.cellCustCityPincode.Text = ""
                 XrBill4SylaRen.lblDLNo.Text = ""
                 XrBill4SylaRen.lblCustPhoneNo.Text = "Phone : "
                 XrBill4SylaRen.lblCustMobileNo.Text = "Mobile : "
@@ -368,14 +374,14 @@ Public Class SylaRen
             XrBill4SylaRen.DataMember = "Proper"
             XrBill4SylaRen.cellNo.DataBindings.Add("Text", dtProperProduct, "Proper.SNo")
 
-            XrBill4SylaRen.cellProductName.DataBindings.Add("Text", dtProperProduct, "Proper.ProductName")
+            XrBill4SylaRen.cellProductName.DataBindings.Add("Text", dtProperProduct, "Proper.ProductFullName")
 
             XrBill4SylaRen.cellBrand.DataBindings.Add("Text", dtProperProduct, "Proper.BrandName")
 
             XrBill4SylaRen.cellBatchDesc.DataBindings.Add("Text", dtProperProduct, "Proper.BatchDescription")
             XrBill4SylaRen.cellQty.DataBindings.Add("Text", dtProperProduct, "Proper.Quantity")
-            XrBill4SylaRen.cellRate.DataBindings.Add("Text", dtProperProduct, "Proper.Price", fPrecision4Reports)
-            XrBill4SylaRen.cellProdDisc.DataBindings.Add("Text", dtProperProduct, "Proper.PDiscountAmt", fPrecision4Reports)
+            XrBill4SylaRen.cellRate.DataBindings.Add("Text", dtProperProduct, "Proper.MRP", fPrecision4Reports)
+            XrBill4SylaRen.cellProdDisc.DataBindings.Add("Text", dtProperProduct, "Proper.DiscAmount", fPrecision4Reports)
             Try
                 StoreOption = New Option4Store("OptionGroupID=2 AND ParameterID=63" & " AND StoreCode=" & StoreCode, Con)
                 If StoreOption.StoreSpecificValue = True Then
@@ -532,7 +538,7 @@ Public Class SylaRen
                         cell.Borders = 8
                         row.Cells.Add(cell)
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
-                        cell.Text = drSearch.Item("GrossAmount")
+                        cell.Text = drSearch.Item("GrossAmount1")
                         cell.Width = 70
                         cell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                         cell.Borders = 8
