@@ -82,7 +82,7 @@ Public Class BillPrintTests
     ' Job 3.
     <Fact>
     Public Sub RefusesBillThatIsNotStored()
-        Execute("DELETE FROM BillHeader WHERE StoreCode = @p0 AND BillSeries = @p1 AND BillNumber = @p2", 90, "TS", 999)
+        DeleteBill(999)
         Dim e = Assert.Throws(Of ApplicationException)(Function() Print(999))
         Assert.EndsWith(" is not stored for store 90 - ssp_BillCopyHeader4Print", e.Message)
     End Sub
@@ -94,7 +94,7 @@ Public Class BillPrintTests
         StoreLines(8, {7001, "b1", 1, 100, 0, 5}, {7009, "f1", 1, 0, 0, 5})
         Dim report = Print(8)
         Assert.Equal(6, CType(report.DataSource, DataTable).Rows.Count)
-        Assert.Contains("2 | Product 7009 | 1 |  | Pcs | 0.00 | ", report.PlainTextLayout().Split({vbCrLf, vbLf}, StringSplitOptions.None))
+        Assert.Contains("2 | Product 7009 | 1 |  | Pcs | 0.00 | ", LayoutLines(report))
     End Sub
 
     <Fact>

@@ -40,10 +40,15 @@ Module Shop
                   Optional ByVal transId As Integer = 1, Optional ByVal totalVat As Decimal = 0, Optional ByVal rod As Decimal = 0,
                   Optional ByVal discountAmount As Decimal = 0, Optional ByVal discountPercentage As Decimal = 0,
                   Optional ByVal calculatedDiscPercentage As Decimal = 0)
-        Execute("DELETE FROM BillHeader WHERE StoreCode = @p0 AND BillSeries = @p1 AND BillNumber = @p2", 90, "TS", number)
+        DeleteBill(number)
         Execute("INSERT INTO BillHeader VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12)",
                 90, BillDate, "TS", number, transId, customerCode, customerName, "Test bill", totalVat, rod,
                 discountAmount, discountPercentage, calculatedDiscPercentage)
+    End Sub
+
+    ' Deletes the bill with its lines, if it is stored.
+    Sub DeleteBill(ByVal number As Integer)
+        Execute("DELETE FROM BillHeader WHERE StoreCode = @p0 AND BillSeries = @p1 AND BillNumber = @p2", 90, "TS", number)
     End Sub
 
     ' Stores the bill's lines, each {ProductCode, BatchDescription, Quantity, Price, PDiscountAmt, Tax};
@@ -64,8 +69,13 @@ Module Shop
         Return bill.CreatePrint()
     End Function
 
+    ' The lines of the report's plain-text layout.
+    Function LayoutLines(ByVal report As XtraReport) As String()
+        Return report.PlainTextLayout().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+    End Function
+
     ' The lines of the plain-text layout of bill TS<number>.
     Function PrintLines(ByVal number As Integer) As String()
-        Return Print(number).PlainTextLayout().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+        Return LayoutLines(Print(number))
     End Function
 End Module
