@@ -35,6 +35,8 @@ Partial Public Class RBill4SylaRen
             ' alignment.
             If cellNo.Text.Contains(".") Then
                 cellNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+            Else
+                cellNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
             End If
         Catch ex As Exception
 

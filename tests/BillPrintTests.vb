@@ -24,6 +24,11 @@ Public Class BillPrintTests
         Assert.Contains("VAT 5.00 | 1350 | 67.50", lines)
         Assert.Contains("Net Amount               | 2099.00", lines)
         Assert.Contains("Rupees Two Thousand Ninety Nine Only", lines)
+
+        ' Fractional quantities are summed as they are, not rounded.
+        StoreBill(9)
+        StoreLines(9, {7003, "k1", 0.5D, 100, 0, 5}, {7003, "k2", 1, 100, 0, 5})
+        Assert.Contains("1 | Product 7003 | 1.5 | 100.00 | Pcs | 0.00 | 150.00", PrintLines(9))
     End Sub
 
     <Fact>

@@ -117,7 +117,7 @@ Public Class SylaRen
         Dim iCount As Integer = 65
         Dim Count As Integer = 0
         Dim decTotalAmount As Decimal
-        Dim iQuantity As Integer = 0
+        Dim iQuantity As Decimal = 0
         Dim decTotalDiscAmt As Decimal
         Dim decAmount As Decimal
         Dim xmlDoc As XmlDocument
@@ -232,8 +232,6 @@ Public Class SylaRen
                         ' Batch names are joined with a trailing comma. For example, two batches
                         ' give "B1,B2,".
                         batchid = batchid & UCase(row.Item("BatchDescription")) & ","
-                        ' iQuantity is an Integer, so each sum of Val results is rounded to a
-                        ' whole number on assignment.
                         iQuantity = iQuantity + Val(row.Item("Quantity"))
                         decTotalDiscAmt = decTotalDiscAmt + Val(row.Item("PDiscountAmt"))
                         decAmount = decAmount + Val(row.Item("AmountWithOutProductDisc"))
