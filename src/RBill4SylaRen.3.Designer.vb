@@ -1,4 +1,0 @@
-Partial Class RBill4SylaRen
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
