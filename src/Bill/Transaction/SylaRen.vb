@@ -113,29 +113,29 @@ Public Class SylaRen
     ''' </summary>
     Public Function CreatePrint() As Object Implements Interfaces.IBillPrint.CreatePrint
 
-        Dim xmlDocument As New XmlDocument
+        Dim xmlDetail As New XmlDocument
         Dim iCount As Integer = 65
         Dim Count As Integer = 0
         Dim decTotalAmount As Decimal
-        Dim iQuantity As Decimal = 0
+        Dim decQuantity As Decimal = 0
         Dim decTotalDiscAmt As Decimal
         Dim decAmount As Decimal
-        Dim xmlDoc As XmlDocument
+        Dim xmlHeader As XmlDocument
         Dim batchid As String
         Dim strCopyHeader, strCopyDetail As String
         Dim CityName, StoreName As String
-        Dim [structure] As City
+        Dim CityData As City
         Dim Header As XmlNode
-        Dim StoreNode As XmlNodeList
+        Dim ProductNodes As XmlNodeList
         Dim fPrecision4Trans As String
         Dim fPrecision4Reports As String
 
         Dim cNumberSeries As NumberSeries
         Dim rowData() As DataRow
-        Dim dsProductBarcode4Print As DataSet
+        Dim dsBillDetail4Print As DataSet
         Dim dtProperProduct As DataTable
         Dim objRow As DataRow
-        Dim drTaxTable As DataRow
+        Dim drBillDetail As DataRow
         Dim rowCount As Double
         ' This local ParamTable shadows the class-level one, which this method never uses.
         Dim ParamTable As Hashtable
@@ -163,7 +163,7 @@ Public Class SylaRen
 
             ' The printed invoice number is the series followed by the number. For example, "SC"
             ' and 42 give "SC42".
-            Dim strFullBillIdenting As String = Print_TransactionSeries & Print_TransactionNumber
+            Dim strFullBillNumber As String = Print_TransactionSeries & Print_TransactionNumber
             strCopyHeader = GetBillCopyHeader4Print(Con, ParamTable, ticketType)
 
             strCopyDetail = GetBillCopyDetail4Print(Con, ParamTable, ticketType)
@@ -172,14 +172,14 @@ Public Class SylaRen
             If strCopyHeader.Contains("<BillInfo>") Then
                 Dim xmlDocument1 As New XmlDocument
                 xmlDocument1.LoadXml(strCopyHeader)
-                xmlDoc = xmlDocument1
+                xmlHeader = xmlDocument1
             Else
                 Throw New ApplicationException(strCopyHeader & " - ssp_BillCopyHeader4Print")
             End If
             If strCopyDetail.Contains("<BillInfo>") Then
                 Dim xmlDocument1 As New XmlDocument
                 xmlDocument1.LoadXml(strCopyDetail)
-                xmlDocument = xmlDocument1
+                xmlDetail = xmlDocument1
             Else
                 Throw New ApplicationException(strCopyDetail & " - ssp_BillCopyDetail4Print")
             End If
@@ -188,8 +188,8 @@ Public Class SylaRen
             ' inferred from it and holds one row per product batch.
             Dim reader As New StringReader(strCopyDetail)
 
-            dsProductBarcode4Print = New DataSet("Products")
-            dsProductBarcode4Print.ReadXml(reader)
+            dsBillDetail4Print = New DataSet("Products")
+            dsBillDetail4Print.ReadXml(reader)
 
             dtProperProduct = New DataTable("Proper") ' create new data table
 
@@ -208,43 +208,43 @@ Public Class SylaRen
             ' product. This relies on rows of one product being adjacent in the detail XML. The
             ' upper bound is fixed when the loop starts. Example: rows A, A, A, B merge A at
             ' iCount 0, jump to 2, and Next moves to 3 for B.
-            For iCount = 0 To dsProductBarcode4Print.Tables(0).Rows.Count - 1
+            For iCount = 0 To dsBillDetail4Print.Tables(0).Rows.Count - 1
                 objRow = dtProperProduct.NewRow()
                 Count = Count + 1
                 ' The serial number counts merged products, not source rows.
                 objRow(0) = Count
-                objRow(1) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("ProductFullName")
-                objRow(4) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Price")
-                objRow(6) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Quantity")
-                objRow(7) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc")
-                objRow(9) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("BrandName")
-                objRow(10) = dsProductBarcode4Print.Tables(0).Rows(iCount).Item("UnitDescription")
+                objRow(1) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("ProductFullName")
+                objRow(4) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("Price")
+                objRow(6) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("Quantity")
+                objRow(7) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc")
+                objRow(9) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("BrandName")
+                objRow(10) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("UnitDescription")
                 ' The product code goes unquoted into the filter expression, so it must be a
                 ' numeric value. Sorting by BatchDescription fixes the order of batches in the
                 ' joined list.
-                rowData = dsProductBarcode4Print.Tables(0).Select("ProductCode=" & dsProductBarcode4Print.Tables(0).Rows(iCount).Item("ProductCode"), "BatchDescription ASC")
+                rowData = dsBillDetail4Print.Tables(0).Select("ProductCode=" & dsBillDetail4Print.Tables(0).Rows(iCount).Item("ProductCode"), "BatchDescription ASC")
                 batchid = "" 'Setting string empty intially 
                 If rowData.Length > 1 Then
-                    iQuantity = 0
+                    decQuantity = 0
                     decTotalDiscAmt = 0
                     decAmount = 0
                     For Each row As DataRow In rowData
                         ' Batch names are joined with a trailing comma. For example, two batches
                         ' give "B1,B2,".
                         batchid = batchid & UCase(row.Item("BatchDescription")) & ","
-                        iQuantity = iQuantity + Val(row.Item("Quantity"))
+                        decQuantity = decQuantity + Val(row.Item("Quantity"))
                         decTotalDiscAmt = decTotalDiscAmt + Val(row.Item("PDiscountAmt"))
                         decAmount = decAmount + Val(row.Item("AmountWithOutProductDisc"))
                     Next
                     iCount = iCount + rowData.Length - 1
 
                 Else
-                    batchid = UCase(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("BatchDescription"))
-                    iQuantity = Val(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("Quantity"))
-                    decTotalDiscAmt = Val(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("PDiscountAmt"))
-                    decAmount = Val(dsProductBarcode4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc"))
+                    batchid = UCase(dsBillDetail4Print.Tables(0).Rows(iCount).Item("BatchDescription"))
+                    decQuantity = Val(dsBillDetail4Print.Tables(0).Rows(iCount).Item("Quantity"))
+                    decTotalDiscAmt = Val(dsBillDetail4Print.Tables(0).Rows(iCount).Item("PDiscountAmt"))
+                    decAmount = Val(dsBillDetail4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc"))
                 End If
-                objRow(6) = iQuantity
+                objRow(6) = decQuantity
                 objRow(7) = decAmount
                 objRow(8) = decTotalDiscAmt
                 objRow(2) = batchid
@@ -254,8 +254,8 @@ Public Class SylaRen
             Next
 
             rowCount = dtProperProduct.Rows.Count
-            Header = xmlDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            StoreNode = xmlDocument.DocumentElement.SelectNodes("//BillInfo/Product")
+            Header = xmlHeader.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
+            ProductNodes = xmlDetail.DocumentElement.SelectNodes("//BillInfo/Product")
 
             ' intialize objects using generated data structure classes.
             BillFormatOG = New OptionGroup("OptionGroupDescription = 'Bill'", Con)
@@ -271,8 +271,8 @@ Public Class SylaRen
             End If
             ' A missing city leaves the name blank instead of stopping the print.
             Try
-                [structure] = New City("CityCode=" & StoreData.City, Con)
-                CityName = [structure].CityName
+                CityData = New City("CityCode=" & StoreData.City, Con)
+                CityName = CityData.CityName
             Catch exp As Exception
                 CityName = ""
             End Try
@@ -314,8 +314,8 @@ Public Class SylaRen
                 Try
                     ' CityName is reused from the store lookup. It is replaced here and becomes
                     ' blank if the customer's city cannot be found.
-                    [structure] = New City("CityCode=" & Customer.CACity, Con)
-                    CityName = [structure].CityName
+                    CityData = New City("CityCode=" & Customer.CACity, Con)
+                    CityName = CityData.CityName
                 Catch exp As Exception
                     CityName = ""
                 End Try
@@ -366,7 +366,7 @@ Public Class SylaRen
                 XrBill4SylaRen.lblInvoiceDate.Text = "Return Date"
                 XrBill4SylaRen.cellTitle.Text = "Tax Return"
             End If
-            XrBill4SylaRen.cellInvoiceNo.Text = strFullBillIdenting
+            XrBill4SylaRen.cellInvoiceNo.Text = strFullBillNumber
             XrBill4SylaRen.cellInvoiceDate.Text = Format(Print_TransactionDate, "dd-MMM-yyyy")
             XrBill4SylaRen.DataSource = dtProperProduct
             XrBill4SylaRen.DataMember = "Proper"
@@ -443,26 +443,26 @@ Public Class SylaRen
             dcKey(0) = dtTaxTable.Columns("TaxDesc")
             dtTaxTable.PrimaryKey = dcKey
             Dim drSearch As DataRow
-            For Each drTaxTable In dsProductBarcode4Print.Tables(0).Rows
+            For Each drBillDetail In dsBillDetail4Print.Tables(0).Rows
                 ' Rows are taken from the unmerged detail, so every batch adds its own tax. Rows
                 ' with zero price or zero tax never enter the breakup.
-                If Val(drTaxTable.Item("Price")) > 0 And Val(drTaxTable.Item("TaxAmount")) > 0 Then
-                    drSearch = dtTaxTable.Rows.Find(drTaxTable.Item("Tax"))
+                If Val(drBillDetail.Item("Price")) > 0 And Val(drBillDetail.Item("TaxAmount")) > 0 Then
+                    drSearch = dtTaxTable.Rows.Find(drBillDetail.Item("Tax"))
                     If Not drSearch Is Nothing Then
-                        drSearch.Item(1) = Val(drSearch.Item(1)) + Val(drTaxTable.Item("TaxAmount"))
-                        drSearch.Item(2) = Val(drSearch.Item(2)) + Val(drTaxTable.Item("GrossAmount1"))
+                        drSearch.Item(1) = Val(drSearch.Item(1)) + Val(drBillDetail.Item("TaxAmount"))
+                        drSearch.Item(2) = Val(drSearch.Item(2)) + Val(drBillDetail.Item("GrossAmount1"))
                         ' TotalAmount is tax plus gross. The formatted string is converted back
                         ' when stored in the Decimal column.
                         drSearch.Item(3) = Format(Val(drSearch.Item(1)) + Val(drSearch.Item(2)), fPrecision4Trans)
                     Else
                         drSearch = dtTaxTable.NewRow()
-                        drSearch.Item(0) = drTaxTable.Item("Tax")
-                        drSearch.Item(1) = drTaxTable.Item("TaxAmount")
-                        drSearch.Item(2) = drTaxTable.Item("GrossAmount1")
+                        drSearch.Item(0) = drBillDetail.Item("Tax")
+                        drSearch.Item(1) = drBillDetail.Item("TaxAmount")
+                        drSearch.Item(2) = drBillDetail.Item("GrossAmount1")
                         drSearch.Item(3) = Format(Val(drSearch.Item(1)) + Val(drSearch.Item(2)), fPrecision4Trans)
                         ' The trailing space separates the symbol from the description when the
                         ' two are joined in the cells.
-                        drSearch.Item(4) = drTaxTable.Item("TaxSymbol") & " "
+                        drSearch.Item(4) = drBillDetail.Item("TaxSymbol") & " "
                         dtTaxTable.Rows.Add(drSearch)
                     End If
                     dtTaxTable.AcceptChanges()
