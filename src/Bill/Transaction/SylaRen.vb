@@ -114,13 +114,13 @@ Public Class SylaRen
     Public Function CreatePrint() As Object Implements Interfaces.IBillPrint.CreatePrint
 
         Dim xmlDetail As New XmlDocument
-        Dim iCount As Integer = 65
+        Dim iCount As Integer
         Dim Count As Integer = 0
         Dim decTotalAmount As Decimal
         Dim decQuantity As Decimal = 0
         Dim decTotalDiscAmt As Decimal
         Dim decAmount As Decimal
-        Dim xmlHeader As XmlDocument
+        Dim xmlHeader As New XmlDocument
         Dim batchid As String
         Dim strCopyHeader, strCopyDetail As String
         Dim CityName, StoreName As String
@@ -170,16 +170,12 @@ Public Class SylaRen
             ' Both fetches return either XML or a message. Anything without a BillInfo element is
             ' treated as an error and thrown with the procedure name appended.
             If strCopyHeader.Contains("<BillInfo>") Then
-                Dim xmlDocument1 As New XmlDocument
-                xmlDocument1.LoadXml(strCopyHeader)
-                xmlHeader = xmlDocument1
+                xmlHeader.LoadXml(strCopyHeader)
             Else
                 Throw New ApplicationException(strCopyHeader & " - ssp_BillCopyHeader4Print")
             End If
             If strCopyDetail.Contains("<BillInfo>") Then
-                Dim xmlDocument1 As New XmlDocument
-                xmlDocument1.LoadXml(strCopyDetail)
-                xmlDetail = xmlDocument1
+                xmlDetail.LoadXml(strCopyDetail)
             Else
                 Throw New ApplicationException(strCopyDetail & " - ssp_BillCopyDetail4Print")
             End If
@@ -470,8 +466,7 @@ Public Class SylaRen
             Next
             If dtTaxTable.Rows.Count = 0 Then XrBill4SylaRen.cellTaxDesc.Text = ""
             XrBill4SylaRen.cellTaxDesc.Borders = (DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom)
-            Dim brdrGrossAmount As DevExpress.XtraPrinting.BorderSide = Nothing
-            brdrGrossAmount = DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
+            Dim brdrGrossAmount As DevExpress.XtraPrinting.BorderSide = DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
             ' The first four tax groups fill the fixed cells. Each group after that adds one new
             ' row to both tblTaxBreakup and tblTotal and raises rowCount by one.
             For i As Integer = 0 To dtTaxTable.Rows.Count - 1
@@ -527,8 +522,6 @@ Public Class SylaRen
 
                     Case Else
                         Dim row As New DevExpress.XtraReports.UI.XRTableRow
-                        row.Height = 25
-                        row = New DevExpress.XtraReports.UI.XRTableRow
                         row.Height = 25
                         Dim cell As New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Text = drSearch.Item("TaxSymbol") & drSearch.Item("TaxDesc")
