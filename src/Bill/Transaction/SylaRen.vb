@@ -504,17 +504,17 @@ Public Class SylaRen
                             row.Height = 25
                             Dim cell As New DevExpress.XtraReports.UI.XRTableCell()
                             cell.Width = 90
-                            cell.Borders = 8
+                            cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                             row.Cells.Add(cell)
 
                             cell = New DevExpress.XtraReports.UI.XRTableCell()
                             cell.Width = 84
-                            cell.Borders = 8
+                            cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                             row.Cells.Add(cell)
 
                             cell = New DevExpress.XtraReports.UI.XRTableCell()
                             cell.Width = 90
-                            cell.Borders = 12
+                            cell.Borders = DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom
                             row.Cells.Add(cell)
                             XrBill4SylaRen.tblTotal.Rows.Add(row)
 
@@ -526,19 +526,19 @@ Public Class SylaRen
                         Dim cell As New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Text = drSearch.Item("TaxSymbol") & drSearch.Item("TaxDesc")
                         cell.Width = 85
-                        cell.Borders = 8
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Text = drSearch.Item("GrossAmount1")
                         cell.Width = 70
                         cell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                        cell.Borders = 8
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Text = Format(Val(drSearch.Item("TaxAmt")), "FIXED")
                         cell.Width = 65
                         cell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                        cell.Borders = 8
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
                         XrBill4SylaRen.tblTaxBreakup.Rows.Insert(i + 1, row)
 
@@ -546,18 +546,18 @@ Public Class SylaRen
                         row.Height = 25
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Width = 90
-                        cell.Borders = 8
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
 
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Width = 84
                         cell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                        cell.Borders = 8
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
                         cell = New DevExpress.XtraReports.UI.XRTableCell()
                         cell.Width = 90
                         cell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
-                        cell.Borders = 12
+                        cell.Borders = DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom
                         row.Cells.Add(cell)
                         XrBill4SylaRen.tblTotal.Rows.Insert(i + 1, row)
                         rowCount = rowCount + 1
