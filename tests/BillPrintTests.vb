@@ -2,7 +2,7 @@ Imports Fennoren.Web.Util4BillPrint
 Imports Xunit
 
 Public Class BillPrintTests
-    ' Job 1: a sale bill with a registered customer, the first product in two batches merged into one line.
+    ' A sale bill with a registered customer, the first product in two batches merged into one line.
     <Fact>
     Public Sub PrintsStoredSaleBill()
         StoreBill(1, totalVat:=148.5D, rod:=0.5D)
@@ -73,7 +73,6 @@ Public Class BillPrintTests
         Assert.Contains("VAT 5.00 | 100.00 | 5.00", lines)
     End Sub
 
-    ' Job 2.
     <Fact>
     Public Sub PrintsReturnBill()
         StoreBill(7, transId:=2)
@@ -84,7 +83,6 @@ Public Class BillPrintTests
         Assert.Contains("Return Date | 30-Nov-2026", lines)
     End Sub
 
-    ' Job 3.
     <Fact>
     Public Sub RefusesBillThatIsNotStored()
         DeleteBill(999)
