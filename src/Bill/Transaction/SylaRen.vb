@@ -211,8 +211,6 @@ Public Class SylaRen
                 objRow(0) = Count
                 objRow(1) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("ProductFullName")
                 objRow(4) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("Price")
-                objRow(6) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("Quantity")
-                objRow(7) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("AmountWithOutProductDisc")
                 objRow(9) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("BrandName")
                 objRow(10) = dsBillDetail4Print.Tables(0).Rows(iCount).Item("UnitDescription")
                 ' The product code goes unquoted into the filter expression, so it must be a
